@@ -63,7 +63,6 @@ Partial Public Class Form1
         Catch ex As TimeoutException
         End Try
     End Sub
-    Private Delegate Sub SendSerialLineToUIThreadDelegate(ByVal [text] As String)
 
 
     Private Sub SendSerialLineToUIThread(ByVal IncomingData As String)

@@ -11,7 +11,7 @@ Public Class NetScan
         Dim nics() As NetworkInterface = NetworkInterface.GetAllNetworkInterfaces
         Dim n As Integer
         Dim props As IPInterfaceProperties
-        Dim ips As UnicastIPAddressCollection
+        Dim ips As UnicastIPAddressInformationCollection
 
         For n = 0 To nics.Length - 1
             props = nics(n).GetIPProperties

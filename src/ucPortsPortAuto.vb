@@ -12,6 +12,29 @@ Partial Public Class ucPortsPortAuto
         AddHandler Load, AddressOf ucPortsPortAuto_Load
     End Sub
 
+    Private Sub ucPortsPortAuto_Load(sender As Object, e As EventArgs)
+        ' Each script is one command a line, with <port> where the selected port goes.
+        s(0, 0) = "Send RTCM v3 corrections (base station)"
+        s(1, 0) = "UNLOGALL <port>" & vbLf & "LOG <port> RTCM1004 ONTIME 1" & vbLf & "LOG <port> RTCM1006 ONTIME 10" & vbLf & "LOG <port> RTCM1019 ONTIME 120" & vbLf & "INTERFACEMODE <port> WELTEREX RTCMV3 OFF"
+        s(0, 1) = "Send RTCM v3 corrections with GLONASS (base station)"
+        s(1, 1) = "UNLOGALL <port>" & vbLf & "LOG <port> RTCM1004 ONTIME 1" & vbLf & "LOG <port> RTCM1012 ONTIME 1" & vbLf & "LOG <port> RTCM1006 ONTIME 10" & vbLf & "LOG <port> RTCM1033 ONTIME 10" & vbLf & "LOG <port> RTCM1019 ONTIME 120" & vbLf & "LOG <port> RTCM1020 ONTIME 120" & vbLf & "INTERFACEMODE <port> WELTEREX RTCMV3 OFF"
+        s(0, 2) = "Send CMR+ corrections (base station)"
+        s(1, 2) = "UNLOGALL <port>" & vbLf & "LOG <port> CMROBS ONTIME 1" & vbLf & "LOG <port> CMRPLUS ONTIME 1" & vbLf & "INTERFACEMODE <port> WELTEREX CMR OFF"
+        s(0, 3) = "Receive RTCM v3 corrections (rover)"
+        s(1, 3) = "INTERFACEMODE <port> RTCMV3 WELTEREX"
+        s(0, 4) = "Send GGA and RMC once a second"
+        s(1, 4) = "LOG <port> GPGGALONG ONTIME 1" & vbLf & "LOG <port> GPRMC ONTIME 1"
+        s(0, 5) = "Stop all logs on this port"
+        s(1, 5) = "UNLOGALL <port>"
+        boxScripts.Items.Clear()
+        For i As Integer = 0 To 11
+            If s(0, i) Is Nothing Then Exit For
+            boxScripts.Items.Add(s(0, i))
+        Next
+        boxScripts.SelectedIndex = 0
+        PopulateTextBox()
+    End Sub
+
     Private Sub WhenParentChanged(sender As Object, e As EventArgs) Handles Me.ParentChanged
         ' ParentChanged also fires when the page is removed, so only refresh when it is now shown.
         ' The selected port may have changed since the last visit.

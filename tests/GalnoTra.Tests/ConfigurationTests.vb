@@ -1,0 +1,41 @@
+Public Class ConfigurationTests
+
+    <Fact>
+    Public Sub K1_CorrectionSourcesLeadsToEachOfItsPages()
+        ConnectSimulator()
+        Run(Sub(f)
+                Click(f.ucHome.lblReceiver)
+                Click(f.ucReceiver.lblCorr)
+            End Sub)
+        Assert.True(Run(Function(f) f.Panel1.Controls.Contains(f.ucReceiverCorr)))
+        Dim links As New Dictionary(Of String, String) From {
+            {"lblGlide", "ucReceiverCorrGlide"}, {"lblSbas", "ucReceiverCorrSbas"}, {"lblOmni", "ucReceiverCorrOmni"},
+            {"lblTerra", "ucReceiverCorrTerra"}, {"lblRTK", "ucReceiverCorrRTK"}, {"lblCell", "ucReceiverCorrCell"}}
+        For Each link In links
+            Dim shown = Run(Function(f)
+                                f.GoToUC(f.ucReceiverCorr)
+                                Click(f.ucReceiverCorr.Controls(link.Key))
+                                Return f.Panel1.Controls(0).Name
+                            End Function)
+            Assert.Equal(link.Value, shown)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub P6_AutoConfigureListsScriptsAndRunSendsTheSelectedOneForThePort()
+        ConnectSimulator()
+        Run(Sub(f)
+                f.SelectedReceiverPort = "COM2"
+                f.GoToUC(f.ucPortsPort)
+                Click(f.ucPortsPort.lblAutoConf)
+            End Sub)
+        Assert.True(Run(Function(f) f.ucPortsPortAuto.boxScripts.Items.Count) >= 3)
+        Assert.StartsWith("UNLOGALL COM2" & vbLf & "LOG COM2 RTCM1004 ONTIME 1", Run(Function(f) f.ucPortsPortAuto.rtbScript.Text))
+
+        Run(Sub(f) Pick(f.ucPortsPortAuto.boxScripts, "Send CMR+ corrections (base station)"))
+        ClearStream()
+        Run(Sub(f) Click(f.ucPortsPortAuto.btnRun))
+        Assert.Equal({"pc>rcvr: UNLOGALL COM2", "pc>rcvr: LOG COM2 CMROBS ONTIME 1", "pc>rcvr: LOG COM2 CMRPLUS ONTIME 1", "pc>rcvr: INTERFACEMODE COM2 WELTEREX CMR OFF"}, Stream())
+        Assert.True(Run(Function(f) f.ucPortsPortAuto.lblSent.Visible))
+    End Sub
+End Class

@@ -1,0 +1,30 @@
+Public Class MainWindowTests
+
+    <Fact>
+    Public Sub C1_StartShowsBannerPortsAndSavedSpeed()
+        Dim items = Run(Function(f) f.boxSerialPort.Items.Cast(Of String).ToList)
+        Assert.Equal({"Network", "Simulator"}, items.Skip(items.Count - 2))
+        Assert.StartsWith("Configuration Utility for WelteRex GNSS Receivers, Version ", Run(Function(f) f.rtbEvents.Text))
+        Assert.Equal("115,200 bps", Run(Function(f) f.boxSerialPortSpeed.Text))
+    End Sub
+
+    <Fact>
+    Public Sub C2_SimulatorConnectShowsIdentityAndTabsAndDisconnectRemovesThem()
+        ConnectSimulator()
+        Dim log = Run(Function(f) f.rtbEvents.Text)
+        Assert.Contains("Connected to port COM1 on the receiver", log)
+        Assert.Contains("Hardware Version: ""simulation""", log)
+        Assert.Contains("Receiver Serial # ""BFN12390236""", log)
+        Assert.Contains("Firmware Version: ""OEM060210RN0000""", log)
+        Assert.Contains("Feature Set: D2LB0G11R (", log)
+        Assert.Equal("Simulation", Run(Function(f) f.lblReceiverModel.Text))
+        Assert.True(Run(Function(f) f.pbReceiver.Visible))
+        Assert.Equal({"Event Log", "Position Status", "Configuration", "Diagnostics", "Wizard"},
+                     Run(Function(f) f.TabControl1.TabPages.Cast(Of TabPage).Select(Function(p) p.Text).ToArray))
+        Assert.True(Run(Function(f) f.Panel1.Controls.Contains(f.ucHome)))
+
+        Run(Sub(f) Click(f.btnSerialConnect))
+        Assert.Equal(1, Run(Function(f) f.TabControl1.TabPages.Count))
+        Assert.Equal("Connect", Run(Function(f) f.btnSerialConnect.Text))
+    End Sub
+End Class
