@@ -46,6 +46,7 @@ Partial Public Class Form1
             cbSendHardwareBreak.Visible = False
             boxSerialPortSpeed.Visible = False
             tbHost.Visible = True
+            btnNetworkScan.Visible = True
         Else
             cbSendHardwareBreak.Visible = True
             boxSerialPortSpeed.Visible = True

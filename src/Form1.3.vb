@@ -483,7 +483,8 @@ Partial Public Class Form1
                 Case Else : __direction = "N"  'North
             End Select
 
-            SpeedString = cursogr & " Km/Hr"
+            ' RMC gives the speed in knots; one knot is 1.852 km/h.
+            SpeedString = Format(cursogr * 1.852D, "0.0") & " Km/Hr"
             ' Chr(176) is the degree sign. A course of 123.456 is shown as "123.5° (SE)".
             HeadingString = Format(courtr, "0.0").ToString & Chr(176) & " (" & __direction & ")"
 

@@ -174,9 +174,9 @@ Partial Public Class Form1
                 sD = "Number of active sockets: "
                 sD += Replace(aryData(0), ControlChars.Quote, "")
                 ' Socket n sits in fields n*6-5 through n*6 after the count in field 0, so socket
-                ' 1 uses fields 1 to 6 and socket 2 uses fields 7 to 12. The loop needs one field
-                ' beyond the block it is about to read.
-                While UBound(aryData) >= (i * 6 + 1)
+                ' 1 uses fields 1 to 6 and socket 2 uses fields 7 to 12. The loop runs while the
+                ' whole block it is about to read is there.
+                While UBound(aryData) >= (i * 6)
                     sD += vbCrLf + "______________________________________"
                     sD += vbCrLf + "Socket " + Replace(aryData(i * 6 - 5), ControlChars.Quote, "") + _
                         " is " + Replace(aryData(i * 6 - 4), ControlChars.Quote, "")

@@ -96,33 +96,35 @@ Partial Public Class Form1
             ParseSerialLine("#INTERFACEMODEA,COM1,0,84.0,UNKNOWN,0,1.637,004c4020,7a68,10985;USB3,WELTEREX,WELTEREX,ON*4c489cb1")
         End If
 
-        If c = "log lbandtrackstata once" Then ParseSerialLine("#LBANDTRACKSTATA,COM1,0,73.5,FINESTEERING,1769,328196.000,00000000,29FD,12602;1,""98W"",1539902500,1200,974C,00C2,0,-316.186,43.842,4.3840,61.920,1088,2,2,138176,79,0.0001*3E43CB7D")
+        If c = "log lbandtrackstata ontime 1" Then ParseSerialLine("#LBANDTRACKSTATA,COM1,0,73.5,FINESTEERING,1769,328196.000,00000000,29FD,12602;1,""98W"",1539902500,1200,974C,00C2,0,-316.186,43.842,4.3840,61.920,1088,2,2,138176,79,0.0001*3E43CB7D")
 
-        If c = "log terrastarstatusa once" Then ParseSerialLine("#TERRASTARSTATUSA,COM1,0,49.5,FINESTEERING,1769,332336.443,00000000, FDC1,12602;ENABLE,LOCKED,0,DISABLED,ONSHORE*555155A5")
+        If c = "log terrastarstatusa onchanged" Then ParseSerialLine("#TERRASTARSTATUSA,COM1,0,49.5,FINESTEERING,1769,332336.443,00000000, FDC1,12602;ENABLE,LOCKED,0,DISABLED,ONSHORE*555155A5")
 
-        If c = "log terrastarinfoa once" Then ParseSerialLine("#TERRASTARINFOA,COM1,0,79.5,UNKNOWN,0,1.241,00000000,E776,45509;""R142:1541:1081"",TERM,00000101,0,0,0,GEOGATED,0.00000,0.00000,0*9D6A7550")
+        If c = "log terrastarinfoa onchanged" Then ParseSerialLine("#TERRASTARINFOA,COM1,0,79.5,UNKNOWN,0,1.241,00000000,E776,45509;""R142:1541:1081"",TERM,00000101,0,0,0,GEOGATED,0.00000,0.00000,0*9D6A7550")
 
         If c = "log rtksats" Then
-            ' This reply uses space-separated lines starting with "<". A header comes first, then
-            ' the entry count (15), then one line per satellite: eight GPS and seven GLONASS.
-            ParseSerialLine("<RTKSATS ICOM1 0 88.5 FINESTEERING 2202 229411.000 02000000 95e7 16809")
-            ParseSerialLine("<15")
-            ParseSerialLine("<GPS 7 GOOD 00000003")
-            ParseSerialLine("<GPS 30 GOOD 00000003")
-            ParseSerialLine("<GPS 4 GOOD 00000003")
-            ParseSerialLine("<GPS 27 GOOD 00000003")
-            ParseSerialLine("<GPS 26 GOOD 00000003")
-            ParseSerialLine("<GPS 9 GOOD 00000003")
-            ParseSerialLine("<GPS 8 GOOD 00000003")
-            ParseSerialLine("<GPS 16 GOOD 00000003")
+            ' The reply goes through the line assembly, which takes the count and satellite lines
+            ' into the RTK page. It uses space-separated lines starting with "<". A header comes
+            ' first, then the entry count (15), then one line per satellite: eight GPS and seven
+            ' GLONASS.
+            CallBackSerialtoUIThread("<RTKSATS ICOM1 0 88.5 FINESTEERING 2202 229411.000 02000000 95e7 16809" & vbCrLf)
+            CallBackSerialtoUIThread("<15" & vbCrLf)
+            CallBackSerialtoUIThread("<GPS 7 GOOD 00000003" & vbCrLf)
+            CallBackSerialtoUIThread("<GPS 30 GOOD 00000003" & vbCrLf)
+            CallBackSerialtoUIThread("<GPS 4 GOOD 00000003" & vbCrLf)
+            CallBackSerialtoUIThread("<GPS 27 GOOD 00000003" & vbCrLf)
+            CallBackSerialtoUIThread("<GPS 26 GOOD 00000003" & vbCrLf)
+            CallBackSerialtoUIThread("<GPS 9 GOOD 00000003" & vbCrLf)
+            CallBackSerialtoUIThread("<GPS 8 GOOD 00000003" & vbCrLf)
+            CallBackSerialtoUIThread("<GPS 16 GOOD 00000003" & vbCrLf)
 
-            ParseSerialLine("<GLONASS 14-7 GOOD 00000003")
-            ParseSerialLine("<GLONASS 24+2 GOOD 00000003")
-            ParseSerialLine("<GLONASS 17+4 GOOD 00000003")
-            ParseSerialLine("<GLONASS 15 GOOD 00000003")
-            ParseSerialLine("<GLONASS 5+1 GOOD 00000003")
-            ParseSerialLine("<GLONASS 23+3 GOOD 00000001")
-            ParseSerialLine("<GLONASS 4+6 GOOD 00000003")
+            CallBackSerialtoUIThread("<GLONASS 14-7 GOOD 00000003" & vbCrLf)
+            CallBackSerialtoUIThread("<GLONASS 24+2 GOOD 00000003" & vbCrLf)
+            CallBackSerialtoUIThread("<GLONASS 17+4 GOOD 00000003" & vbCrLf)
+            CallBackSerialtoUIThread("<GLONASS 15 GOOD 00000003" & vbCrLf)
+            CallBackSerialtoUIThread("<GLONASS 5+1 GOOD 00000003" & vbCrLf)
+            CallBackSerialtoUIThread("<GLONASS 23+3 GOOD 00000001" & vbCrLf)
+            CallBackSerialtoUIThread("<GLONASS 4+6 GOOD 00000003" & vbCrLf)
         End If
 
         If c = "blah" Then

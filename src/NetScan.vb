@@ -41,6 +41,7 @@ Public Class NetScan
             Dim ipn As Integer = BitConverter.ToInt32(ip1, 0)
             ' Six bytes for a hardware address; left all zero it counts as no reply.
             Dim data As Byte() = New Byte(5) {}
+            SendARP(ipn, 0, data, data.Length)
 
             If data(0) > 0 Or data(1) > 0 Or data(2) > 0 Then
                 'We got a response...

@@ -38,6 +38,8 @@ Partial Class ucPorts
         Me.lblPort3 = New System.Windows.Forms.Label()
         Me.lblPort6 = New System.Windows.Forms.Label()
         Me.lblWaiting = New System.Windows.Forms.Label()
+        Me.dotUnlogall = New System.Windows.Forms.Label()
+        Me.lblUnlogall = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
         'lblHome
@@ -208,11 +210,34 @@ Partial Class ucPorts
         Me.lblWaiting.TabIndex = 104
         Me.lblWaiting.Text = "Waiting for list of ports..."
         '
+        'dotUnlogall
+        '
+        Me.dotUnlogall.BackColor = System.Drawing.Color.Black
+        Me.dotUnlogall.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.dotUnlogall.Location = New System.Drawing.Point(300, 44)
+        Me.dotUnlogall.Name = "dotUnlogall"
+        Me.dotUnlogall.Size = New System.Drawing.Size(4, 4)
+        Me.dotUnlogall.TabIndex = 90
+        '
+        'lblUnlogall
+        '
+        Me.lblUnlogall.AutoSize = True
+        Me.lblUnlogall.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lblUnlogall.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblUnlogall.ForeColor = System.Drawing.Color.Blue
+        Me.lblUnlogall.Location = New System.Drawing.Point(306, 35)
+        Me.lblUnlogall.Name = "lblUnlogall"
+        Me.lblUnlogall.Size = New System.Drawing.Size(101, 20)
+        Me.lblUnlogall.TabIndex = 91
+        Me.lblUnlogall.Text = "Stop Logging"
+        '
         'ucPorts
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.Transparent
+        Me.Controls.Add(Me.lblUnlogall)
+        Me.Controls.Add(Me.dotUnlogall)
         Me.Controls.Add(Me.lblWaiting)
         Me.Controls.Add(Me.lblPort5)
         Me.Controls.Add(Me.lblPort4)
@@ -252,5 +277,7 @@ Partial Class ucPorts
     Friend WithEvents lblPort3 As System.Windows.Forms.Label
     Friend WithEvents lblPort6 As System.Windows.Forms.Label
     Friend WithEvents lblWaiting As System.Windows.Forms.Label
+    Friend WithEvents dotUnlogall As System.Windows.Forms.Label
+    Friend WithEvents lblUnlogall As System.Windows.Forms.Label
 
 End Class

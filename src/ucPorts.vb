@@ -119,4 +119,13 @@ Public Class ucPorts
     Private Sub lblPort6_MouseLeave(sender As Object, e As System.EventArgs) Handles lblPort6.MouseLeave
         lblPort6.Font = Font1
     End Sub
+    Private Sub lblUnlogall_Click(sender As System.Object, e As System.EventArgs) Handles lblUnlogall.Click
+        Form1.GoToUC(Form1.ucPortsUnlogall)
+    End Sub
+    Private Sub lblUnlogall_MouseEnter(sender As Object, e As System.EventArgs) Handles lblUnlogall.MouseEnter
+        lblUnlogall.Font = Font0
+    End Sub
+    Private Sub lblUnlogall_MouseLeave(sender As Object, e As System.EventArgs) Handles lblUnlogall.MouseLeave
+        lblUnlogall.Font = Font1
+    End Sub
 End Class

@@ -27,4 +27,23 @@ Public Class MainWindowTests
         Assert.Equal(1, Run(Function(f) f.TabControl1.TabPages.Count))
         Assert.Equal("Connect", Run(Function(f) f.btnSerialConnect.Text))
     End Sub
+
+    <Fact>
+    Public Sub C9_ScanButtonShowsInNetworkModeOnly()
+        Run(Sub(f)
+                If f.btnSerialConnect.Text <> "Connect" Then Click(f.btnSerialConnect)
+                Pick(f.boxSerialPort, "Network")
+            End Sub)
+        Assert.True(Run(Function(f) f.btnNetworkScan.Visible AndAlso f.tbHost.Visible))
+        Run(Sub(f) Pick(f.boxSerialPort, "Simulator"))
+        Assert.False(Run(Function(f) f.btnNetworkScan.Visible))
+    End Sub
+
+    <Fact>
+    Public Sub C7_RmcSpeedShowsInKilometresPerHour()
+        ConnectSimulator()
+        Run(Sub(f) Click(f.btnRMCon))
+        Assert.Equal("41.5 Km/Hr", Run(Function(f) f.lblStatSpeed.Text))
+        Assert.Equal("84.4" & Chr(176) & " (E)", Run(Function(f) f.lblStatHeading.Text))
+    End Sub
 End Class
