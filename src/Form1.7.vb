@@ -313,6 +313,8 @@ Partial Public Class Form1
 
                 GoToUC(ucHome)
                 GoToUCWizard(ucWizHome)
+                ' The connect-error countdown starts here, as on a serial connection.
+                SecondsUntilConnectError = 5
             Case 5
                 CallBackSerialtoUIThread(Value)
             Case 100 'the socket is disconnected

@@ -81,7 +81,10 @@ Public Module Ui
                            End Function) Then Throw New TimeoutException("No dialog for " & b)
             Run(Sub(f)
                     texts.Add(DialogText(dialog))
-                    Dim button = AllControls(dialog).OfType(Of Button).First(Function(x) x.Text.Replace("&", "") = b)
+                    ' "Save|name" types the name into the file dialog's name box before pressing Save.
+                    Dim parts = b.Split("|"c)
+                    If parts.Length > 1 Then AllControls(dialog).OfType(Of ComboBox).First(Function(x) x.DropDownStyle = ComboBoxStyle.DropDown).Text = parts(1)
+                    Dim button = AllControls(dialog).OfType(Of Button).First(Function(x) x.Text.Replace("&", "") = parts(0))
                     button.PerformClick()
                 End Sub)
             WaitFor(Function(f) Not Application.OpenForms.Cast(Of Form).Contains(dialog))
@@ -103,6 +106,16 @@ Public Module Ui
                 Pick(f.boxSerialPort, "Simulator")
                 Click(f.btnSerialConnect)
                 f.TabControl1.SelectedTab = f.tabConfig
+            End Sub)
+    End Sub
+
+    ''' <summary>Connects in Network mode to the host given, as a user does.</summary>
+    Public Sub ConnectNetwork(host As String)
+        Run(Sub(f)
+                If f.btnSerialConnect.Text <> "Connect" Then Click(f.btnSerialConnect)
+                Pick(f.boxSerialPort, "Network")
+                f.tbHost.Text = host
+                Click(f.btnSerialConnect)
             End Sub)
     End Sub
 
