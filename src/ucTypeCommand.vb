@@ -49,8 +49,9 @@ Public Class ucTypeCommand
         Dim ArrayOfCommands() As String
         Dim nCommand As Integer
 
-        ' Multiline TextBox lines end in CRLF, so "A\r\n\r\nB" gives {"A", "", "B"}.
-        ArrayOfCommands = Split(tbCommands.Text, vbCrLf)
+        ' One entry per line of the box, whatever line ending the platform's TextBox uses, so
+        ' "A", an empty line and "B" give {"A", "", "B"}.
+        ArrayOfCommands = tbCommands.Lines
         For nCommand = 0 To UBound(ArrayOfCommands)
 
             ' Only empty lines are skipped; a line of spaces is still sent.

@@ -10,15 +10,24 @@ Public Module Ui
     Private TheForm As Form1
     ''' <summary>An exception that a handler threw on the UI thread, raised again in the test.</summary>
     Private UiError As Exception
+    ''' <summary>The event log, the speed box and the host box as the window opened.</summary>
+    Public StartState As String()
 
     ''' <summary>The one Form1, created and run on its own thread on first use.</summary>
     Public Function Main() As Form1
         SyncLock Shown
             If TheForm Is Nothing Then
+                ' Settings a user saved in an earlier session, which the form loads as it opens.
+                My.Settings.SavedSerialBaudRate = "57600"
+                My.Settings.SavedHostname = "127.0.0.1:3001"
+                My.Settings.Save()
                 Dim t As New Thread(Sub()
                                         AddHandler Application.ThreadException, Sub(s, e) UiError = e.Exception
                                         TheForm = Global.GalnoTra.My.MyProject.Forms.Form1
-                                        AddHandler TheForm.Shown, Sub() Shown.Set()
+                                        AddHandler TheForm.Shown, Sub()
+                                                                      StartState = {TheForm.rtbEvents.Text, TheForm.boxSerialPortSpeed.Text, TheForm.tbHost.Text}
+                                                                      Shown.Set()
+                                                                  End Sub
                                         Application.Run(TheForm)
                                     End Sub)
                 t.IsBackground = True
@@ -79,14 +88,14 @@ Public Module Ui
                                dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x IsNot f AndAlso x.Modal)
                                Return dialog IsNot Nothing
                            End Function) Then Throw New TimeoutException("No dialog for " & b)
-            Run(Sub(f)
-                    texts.Add(DialogText(dialog))
-                    ' "Save|name" types the name into the file dialog's name box before pressing Save.
-                    Dim parts = b.Split("|"c)
-                    If parts.Length > 1 Then AllControls(dialog).OfType(Of ComboBox).First(Function(x) x.DropDownStyle = ComboBoxStyle.DropDown).Text = parts(1)
-                    Dim button = AllControls(dialog).OfType(Of Button).First(Function(x) x.Text.Replace("&", "") = parts(0))
-                    button.PerformClick()
-                End Sub)
+            ' The dialog is answered on its own thread, which may be a worker's.
+            dialog.Invoke(New Action(Sub()
+                                         texts.Add(DialogText(dialog))
+                                         ' "Save|name" types the name into the file dialog's name box before pressing Save.
+                                         Dim parts = b.Split("|"c)
+                                         If parts.Length > 1 Then AllControls(dialog).OfType(Of ComboBox).First(Function(x) x.DropDownStyle = ComboBoxStyle.DropDown).Text = parts(1)
+                                         AllControls(dialog).OfType(Of Button).First(Function(x) x.Text.Replace("&", "") = parts(0)).PerformClick()
+                                     End Sub))
             WaitFor(Function(f) Not Application.OpenForms.Cast(Of Form).Contains(dialog))
         Next
         Main.EndInvoke(done)
