@@ -65,6 +65,15 @@ Public Module Ui
         GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, New Object() {EventArgs.Empty})
     End Sub
 
+    Public Sub Pick(box As ComboBox, index As Integer)
+        Pick(box, CStr(box.Items(index)))
+    End Sub
+
+    ''' <summary>Clicks a cell of a grid, such as its Change, Activate or Mount button.</summary>
+    Public Sub ClickCell(grid As DataGridView, column As Integer, row As Integer)
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, New Object() {New DataGridViewCellEventArgs(column, row)})
+    End Sub
+
     ''' <summary>Waits up to the given seconds for a condition read on the UI thread.</summary>
     Public Function WaitFor(cond As Func(Of Form1, Boolean), Optional seconds As Double = 10) As Boolean
         Dim until As Date = Now.AddSeconds(seconds)
@@ -137,6 +146,20 @@ Public Module Ui
     Public Sub ClearStream()
         Run(Sub(f) f.rtbDataStream.Clear())
     End Sub
+
+    ''' <summary>Clicks as the action says and returns the commands it sent.</summary>
+    Public Function Sent(a As Action(Of Form1)) As String()
+        ClearStream()
+        Run(a)
+        Return Stream().Where(Function(l) l.StartsWith("pc>rcvr: ")).Select(Function(l) l.Substring(9)).ToArray
+    End Function
+
+    ''' <summary>Like Sent, for an action that opens dialogs, answered with the buttons given.</summary>
+    Public Function SentAnswering(a As Action(Of Form1), ParamArray buttons() As String) As String()
+        ClearStream()
+        Answer(a, buttons)
+        Return Stream().Where(Function(l) l.StartsWith("pc>rcvr: ")).Select(Function(l) l.Substring(9)).ToArray
+    End Function
 
     Public Function AllControls(c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(AllControls(x)))
