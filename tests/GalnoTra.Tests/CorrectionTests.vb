@@ -18,17 +18,8 @@ Public Class CorrectionTests
                 Click(f.ucReceiver.lblCorr)
             End Sub)
         Assert.True(Run(Function(f) f.Panel1.Controls.Contains(f.ucReceiverCorr)))
-        Dim links As New Dictionary(Of String, String) From {
-            {"lblGlide", "ucReceiverCorrGlide"}, {"lblSbas", "ucReceiverCorrSbas"}, {"lblOmni", "ucReceiverCorrOmni"},
-            {"lblTerra", "ucReceiverCorrTerra"}, {"lblRTK", "ucReceiverCorrRTK"}, {"lblCell", "ucReceiverCorrCell"}}
-        For Each link In links
-            Dim shown = Run(Function(f)
-                                f.GoToUC(f.ucReceiverCorr)
-                                Click(f.ucReceiverCorr.Controls(link.Key))
-                                Return f.Panel1.Controls(0).Name
-                            End Function)
-            Assert.Equal(link.Value, shown)
-        Next
+        Assert.Equal({"ucReceiverCorrGlide", "ucReceiverCorrSbas", "ucReceiverCorrOmni", "ucReceiverCorrTerra", "ucReceiverCorrRTK", "ucReceiverCorrCell"},
+                     {"lblGlide", "lblSbas", "lblOmni", "lblTerra", "lblRTK", "lblCell"}.Select(Function(l) Follow(Function(f) f.ucReceiverCorr, l)))
     End Sub
 
     <Fact>

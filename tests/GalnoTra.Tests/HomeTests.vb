@@ -17,16 +17,8 @@ Public Class HomeTests
     <Fact>
     Public Sub H1_HomeLinksOpenTheirPagesAndSaveSendsSaveconfig()
         ConnectSimulator()
-        Dim links As New Dictionary(Of String, String) From {
-            {"lblReceiver", "ucReceiver"}, {"lblPorts", "ucPorts"}, {"lblScripts", "ucScripts"}, {"lblType", "ucTypeCommand"}}
-        For Each link In links
-            Dim shown = Run(Function(f)
-                                f.GoToUC(f.ucHome)
-                                Click(f.ucHome.Controls(link.Key))
-                                Return f.Panel1.Controls(0).Name
-                            End Function)
-            Assert.Equal(link.Value, shown)
-        Next
+        Assert.Equal({"ucReceiver", "ucPorts", "ucScripts", "ucTypeCommand"},
+                     {"lblReceiver", "lblPorts", "lblScripts", "lblType"}.Select(Function(l) Follow(Function(f) f.ucHome, l)))
         Run(Sub(f) f.GoToUC(f.ucHome))
         ClearStream()
         Run(Sub(f) Click(f.ucHome.btnSaveConfig))

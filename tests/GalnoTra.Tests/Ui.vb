@@ -147,6 +147,15 @@ Public Module Ui
         Run(Sub(f) f.rtbDataStream.Clear())
     End Sub
 
+    ''' <summary>Shows a page in the Configuration tab, follows one of its links and names the page then shown.</summary>
+    Public Function Follow(page As Func(Of Form1, UserControl), link As String) As String
+        Return Run(Function(f)
+                       f.GoToUC(page(f))
+                       Click(page(f).Controls(link))
+                       Return f.Panel1.Controls(0).Name
+                   End Function)
+    End Function
+
     ''' <summary>Clicks as the action says and returns the commands it sent.</summary>
     Public Function Sent(a As Action(Of Form1)) As String()
         ClearStream()
