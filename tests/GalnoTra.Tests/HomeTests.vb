@@ -120,6 +120,13 @@ Public Class HomeTests
             Assert.True(Run(Function(f) f.ucScriptsDownload.btnSave.Visible))
             Assert.Equal("Download", Run(Function(f) f.ucScriptsDownload.btnDownload.Text))
         End Using
+        Dim saved = Path.Combine(Path.GetTempPath(), "galnotra-scripts-" & Guid.NewGuid.ToString("N") & ".txt")
+        Try
+            Answer(Sub(f) Click(f.ucScriptsDownload.btnSave), "Save|" & saved)
+            Assert.Equal(Scripts, IO.File.ReadAllText(saved))
+        Finally
+            IO.File.Delete(saved)
+        End Try
 
         Run(Sub(f) Click(f.ucScriptsDownload.lblScripts))
         Assert.Equal({"Rover", "Empty", "Base"}, Run(Function(f) f.ucScripts.boxScripts.Items.Cast(Of String).ToArray))
