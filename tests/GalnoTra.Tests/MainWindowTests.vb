@@ -32,7 +32,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub C9_ScanButtonShowsInNetworkModeOnly()
         Run(Sub(f)
-                If f.btnSerialConnect.Text <> "Connect" Then Click(f.btnSerialConnect)
+                Disconnect(f)
                 Pick(f.boxSerialPort, "Network")
             End Sub)
         Assert.True(Run(Function(f) f.btnNetworkScan.Visible AndAlso f.tbHost.Visible))
@@ -43,7 +43,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub C4_ChoosingACommPortEntrySelectsItsNumberAndShowsTheResetOption()
         Run(Sub(f)
-                If f.btnSerialConnect.Text <> "Connect" Then Click(f.btnSerialConnect)
+                Disconnect(f)
                 f.boxSerialPort.Items.Insert(0, "COM7 (USB Serial)")
                 Pick(f.boxSerialPort, "COM7 (USB Serial)")
             End Sub)
@@ -64,7 +64,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub C4_TheSpeedListAndTheSpeedInUseAgree()
         Run(Sub(f)
-                If f.btnSerialConnect.Text <> "Connect" Then Click(f.btnSerialConnect)
+                Disconnect(f)
                 Pick(f.boxSerialPortSpeed, "38,400 bps")
             End Sub)
         Assert.Equal(38400, Run(Function(f) f.SerialPortSpeed))

@@ -32,7 +32,7 @@ Public Class NetworkTests
     Public Sub C3_BadHostEntriesAreRefusedWithTheirMessages()
         Dim refused = Function(host As String)
                           Return Answer(Sub(f)
-                                            If f.btnSerialConnect.Text <> "Connect" Then Click(f.btnSerialConnect)
+                                            Disconnect(f)
                                             Pick(f.boxSerialPort, "Network")
                                             f.tbHost.Text = host
                                             Click(f.btnSerialConnect)

@@ -117,10 +117,15 @@ Public Module Ui
         Return CStr(field.GetValue(dialog))
     End Function
 
+    ''' <summary>Presses Disconnect if the form is connected.</summary>
+    Public Sub Disconnect(f As Form1)
+        If f.btnSerialConnect.Text <> "Connect" Then Click(f.btnSerialConnect)
+    End Sub
+
     ''' <summary>Connects to the built-in Simulator from a disconnected state, as a user does.</summary>
     Public Sub ConnectSimulator()
         Run(Sub(f)
-                If f.btnSerialConnect.Text <> "Connect" Then Click(f.btnSerialConnect)
+                Disconnect(f)
                 Pick(f.boxSerialPort, "Simulator")
                 Click(f.btnSerialConnect)
                 f.TabControl1.SelectedTab = f.tabConfig
@@ -130,7 +135,7 @@ Public Module Ui
     ''' <summary>Connects in Network mode to the host given, as a user does.</summary>
     Public Sub ConnectNetwork(host As String)
         Run(Sub(f)
-                If f.btnSerialConnect.Text <> "Connect" Then Click(f.btnSerialConnect)
+                Disconnect(f)
                 Pick(f.boxSerialPort, "Network")
                 f.tbHost.Text = host
                 Click(f.btnSerialConnect)
@@ -160,13 +165,18 @@ Public Module Ui
     Public Function Sent(a As Action(Of Form1)) As String()
         ClearStream()
         Run(a)
-        Return Stream().Where(Function(l) l.StartsWith("pc>rcvr: ")).Select(Function(l) l.Substring(9)).ToArray
+        Return CommandsInStream()
     End Function
 
     ''' <summary>Like Sent, for an action that opens dialogs, answered with the buttons given.</summary>
     Public Function SentAnswering(a As Action(Of Form1), ParamArray buttons() As String) As String()
         ClearStream()
         Answer(a, buttons)
+        Return CommandsInStream()
+    End Function
+
+    ''' <summary>The commands the data stream box shows as sent, without their prefix.</summary>
+    Private Function CommandsInStream() As String()
         Return Stream().Where(Function(l) l.StartsWith("pc>rcvr: ")).Select(Function(l) l.Substring(9)).ToArray
     End Function
 

@@ -56,7 +56,7 @@ Public Class WizardTests
     <Fact>
     Public Sub W3_OpusSurveyIsRefusedBelow38400()
         Run(Sub(f)
-                If f.btnSerialConnect.Text <> "Connect" Then Click(f.btnSerialConnect)
+                Disconnect(f)
                 Pick(f.boxSerialPortSpeed, "19,200 bps")
             End Sub)
         Try
