@@ -29,7 +29,7 @@ Public Class ucScripts
         boxScripts.Items.Clear()
         If Form1.ScriptText.Length > 0 Then
             'parse the file for the scripts
-            Dim SL() As String = Split(Form1.ScriptText, vbCrLf)
+            Dim SL() As String = Split(Replace(Form1.ScriptText, vbCrLf, vbLf), vbLf)
             For i As Integer = 0 To UBound(SL)
                 Dim ln As String = SL(i)
                 If ln.StartsWith("$") Then
@@ -82,7 +82,7 @@ Public Class ucScripts
         If Form1.ScriptText.Length > 0 Then
 
             'parse the file for the scripts
-            Dim SL() As String = Split(Form1.ScriptText, vbCrLf)
+            Dim SL() As String = Split(Replace(Form1.ScriptText, vbCrLf, vbLf), vbLf)
             For i As Integer = 0 To UBound(SL)
                 Dim ln As String = SL(i)
                 If ln.StartsWith("$") Then

@@ -36,9 +36,9 @@ Public Class ucWizBOPUS1
     End Sub
 
     Private Sub btnStartSurvey_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStartSurvey.Click
-        ' OPUS capture needs at least 38,400 bps; on a slower link a message is shown and no
-        ' command reaches the receiver.
-        If Form1.SerialPortSpeed < 38400 Then
+        ' OPUS capture needs at least 38,400 bps; on a slower serial or Simulator link a message is
+        ' shown and no command reaches the receiver. A Network link has no serial speed.
+        If Form1.SerialPort >= 0 And Form1.SerialPortSpeed < 38400 Then
             MsgBox("You need to be connected at 38,400 bps or faster for OPUS data capture.")
             Exit Sub
         End If

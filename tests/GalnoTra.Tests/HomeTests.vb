@@ -54,7 +54,8 @@ Public Class HomeTests
     <Fact>
     Public Sub S1_ScriptsFromTheWorkingFolderListViewAndRunWithoutComments()
         Try
-            OpenScripts(Scripts)
+            ' A file written on Linux ends its lines in LF alone.
+            OpenScripts(Scripts.Replace(vbCrLf, vbLf))
             Assert.Equal({"Rover", "Empty", "Base"}, Run(Function(f) f.ucScripts.boxScripts.Items.Cast(Of String).ToArray))
             Run(Sub(f) Click(f.ucScripts.btnNext))
             Assert.Equal("Rover", Run(Function(f) f.ucScriptsRun.lblScriptName.Text))

@@ -3,8 +3,8 @@ Imports System.IO
 Public Class WizardTests
 
     ''' <summary>Opens the Wizard tab's base station wizard and presses the path given.</summary>
-    Private Sub OpenBaseWizard(path As String)
-        ConnectSimulator()
+    Private Sub OpenBaseWizard(path As String, Optional host As String = Nothing)
+        If host Is Nothing Then ConnectSimulator() Else ConnectNetwork(host)
         Run(Sub(f)
                 f.TabControl1.SelectedTab = f.tabWizard
                 Click(f.ucWizHome.btnBaseStationWizard)
@@ -70,26 +70,39 @@ Public Class WizardTests
     End Sub
 
     <Fact>
-    Public Sub W3_OpusSurveyLogsTheReceivedBytesToAFileUntilStopped()
+    Public Sub W3_OpusSurveyOverNetworkLogsTheReceivedBytesToAFileUntilStopped()
         Dim file = Path.Combine(Path.GetTempPath(), "galnotra-opus-" & Guid.NewGuid.ToString("N") & ".txt")
-        Try
-            OpenBaseWizard("btnOPUSSurvey")
-            ClearStream()
-            Answer(Sub(f) Click(f.ucWizBOPUS1.btnStartSurvey), "Save|" & file)
-            Assert.Equal({"pc>rcvr: movingbasestation disable", "pc>rcvr: fix none", "pc>rcvr: UNLOGALL THISPORT", "pc>rcvr: LOG THISPORT RANGEA ONTIME 10", "pc>rcvr: LOG THISPORT BESTPOSA ONTIME 60",
-                          "pc>rcvr: LOG THISPORT IONUTCA ONTIME 10", "pc>rcvr: LOG THISPORT RAWEPHEMA ONTIME 10", "pc>rcvr: LOG THISPORT GLORAWEPHEMA ONTIME 10", "pc>rcvr: LOG THISPORT VERSIONA ONTIME 600"}, Stream())
-            Assert.True(Run(Function(f) f.Panel2.Controls.Contains(f.ucWizBOPUS2)))
+        Using receiver As New TestReceiver
+            Try
+                ' The serial speed is not the Network link's, so a slow one must not refuse it.
+                Run(Sub(f)
+                        Disconnect(f)
+                        Pick(f.boxSerialPortSpeed, "19,200 bps")
+                    End Sub)
+                OpenBaseWizard("btnOPUSSurvey", receiver.Host)
+                receiver.WaitFor("log versiona once")
+                Answer(Sub(f) Click(f.ucWizBOPUS1.btnStartSurvey), "Save|" & file)
+                Assert.Equal({"movingbasestation disable", "fix none", "UNLOGALL THISPORT", "LOG THISPORT RANGEA ONTIME 10", "LOG THISPORT BESTPOSA ONTIME 60",
+                              "LOG THISPORT IONUTCA ONTIME 10", "LOG THISPORT RAWEPHEMA ONTIME 10", "LOG THISPORT GLORAWEPHEMA ONTIME 10", "LOG THISPORT VERSIONA ONTIME 600"},
+                             Enumerable.Range(0, 9).Select(Function(i) receiver.ReadCommand()).ToArray)
+                Assert.True(Run(Function(f) f.Panel2.Controls.Contains(f.ucWizBOPUS2)))
 
-            Run(Sub(f) f.CallBackSerialtoUIThread("#RANGEA,COM1,0,60.0;12,1*0a0b0c0d" & vbCrLf))
-            Assert.Equal("#RANGEA,COM1,0,60.0;12,1*0a0b0c0d" & vbCrLf, IO.File.ReadAllText(file))
-            Assert.Equal("Bytes Received: 35", Run(Function(f) f.ucWizBOPUS2.lblDiagText1.Text))
+                receiver.Send("#RANGEA,COM1,0,60.0;12,1*0a0b0c0d" & vbCrLf)
+                Assert.True(WaitFor(Function(f) f.ucWizBOPUS2.lblDiagText1.Text = "Bytes Received: 35"))
+                Assert.Equal("#RANGEA,COM1,0,60.0;12,1*0a0b0c0d" & vbCrLf, IO.File.ReadAllText(file))
 
-            Assert.Equal({"unlogall thisport", "log thisport gpggalong ontime 1"}, Sent(Sub(f) Click(f.ucWizBOPUS2.btnStopSurvey)))
-            Assert.True(Run(Function(f) f.Panel2.Controls.Contains(f.ucWizBOPUS3) AndAlso Not f.TimerDiag.Enabled))
-        Finally
-            Run(Sub(f) f.TimerDiag.Enabled = False)
-            IO.File.Delete(file)
-        End Try
+                Run(Sub(f) Click(f.ucWizBOPUS2.btnStopSurvey))
+                Assert.Equal({"unlogall thisport", "log thisport gpggalong ontime 1"}, {receiver.ReadCommand(), receiver.ReadCommand()})
+                Assert.True(Run(Function(f) f.Panel2.Controls.Contains(f.ucWizBOPUS3) AndAlso Not f.TimerDiag.Enabled))
+            Finally
+                Run(Sub(f)
+                        f.TimerDiag.Enabled = False
+                        Disconnect(f)
+                        Pick(f.boxSerialPortSpeed, "115,200 bps")
+                    End Sub)
+                IO.File.Delete(file)
+            End Try
+        End Using
     End Sub
 
     <Fact>
