@@ -33,10 +33,7 @@ Public Class HomeTests
         ' Enter in the box starts a new line the way the platform does (a line feed under Mono).
         Run(Sub(f) f.ucTypeCommand.tbCommands.Text = String.Join(Environment.NewLine, {"unlogall", "", "log bestposa once", "saveconfig"}))
         Assert.True(Run(Function(f) f.ucTypeCommand.btnSend.Enabled))
-        ClearStream()
-        Run(Sub(f) Click(f.ucTypeCommand.btnSend))
-        Dim sent = Stream().Where(Function(l) l.StartsWith("pc>rcvr: ")).ToArray
-        Assert.Equal({"pc>rcvr: unlogall", "pc>rcvr: log bestposa once", "pc>rcvr: saveconfig"}, sent)
+        Assert.Equal({"unlogall", "log bestposa once", "saveconfig"}, Sent(Sub(f) Click(f.ucTypeCommand.btnSend)))
         Run(Sub(f) f.ucTypeCommand.tbCommands.Text = "")
         Assert.False(Run(Function(f) f.ucTypeCommand.btnSend.Enabled))
     End Sub
@@ -67,9 +64,7 @@ Public Class HomeTests
                     Click(f.ucScripts.btnNext)
                 End Sub)
             Assert.Contains("\red255\green0\blue0", Run(Function(f) f.ucScriptsRun.rtbScript.Rtf))
-            ClearStream()
-            Run(Sub(f) Click(f.ucScriptsRun.btnRun))
-            Assert.Equal({"pc>rcvr: unlogall", "pc>rcvr: log gpggalong ontime 1"}, Stream().Where(Function(l) l.StartsWith("pc>")))
+            Assert.Equal({"unlogall", "log gpggalong ontime 1"}, Sent(Sub(f) Click(f.ucScriptsRun.btnRun)))
         Finally
             IO.File.Delete(Path.Combine(Environment.CurrentDirectory, "welterexscripts.txt"))
         End Try
