@@ -228,7 +228,7 @@ Partial Public Class Form1
         Catch ex As ManagementException
             MessageBox.Show("An error occurred while querying for WMI data: " & ex.Message)
         End Try
-        Dim DefaultSelection As Integer = 1 'default to first item on list
+        Dim DefaultSelection As Integer = -1 'Network, the first item on a list with no COM ports
         Dim PriorSelectionFound As Boolean = False
         Dim PriorSelectionNum As Integer = 0
         Dim NextPriorSelectionNum As Integer = 0
@@ -248,14 +248,16 @@ Partial Public Class Form1
             If boxSerialPort.Items.Count = 0 Then DefaultSelection = CInt(portname)
             portname = "COM" & portname
             Dim desc As String = ""
-            For Each queryObj As ManagementObject In objItems
-                Dim s As String = CStr(queryObj("Name"))
-                ' InStr is 1-based, and i - 2 also drops the space before the bracket. For
-                ' example, "USB Serial (COM3)" gives i = 12 and a description of "USB Serial". If
-                ' several WMI entries match, the last one wins.
-                Dim i As Integer = InStr(s, "(" & portname & ")")
-                If i Then desc = " (" & s.Substring(0, i - 2) & ")"
-            Next
+            If objItems IsNot Nothing Then
+                For Each queryObj As ManagementObject In objItems
+                    Dim s As String = CStr(queryObj("Name"))
+                    ' InStr is 1-based, and i - 2 also drops the space before the bracket. For
+                    ' example, "USB Serial (COM3)" gives i = 12 and a description of "USB Serial". If
+                    ' several WMI entries match, the last one wins.
+                    Dim i As Integer = InStr(s, "(" & portname & ")")
+                    If i Then desc = " (" & s.Substring(0, i - 2) & ")"
+                Next
+            End If
             boxSerialPort.Items.Add(portname & desc)
             ' PriorSelectionNum counts list entries, so NextPriorSelectionNum becomes the saved
             ' port's index. If that port is absent, the index stays 0 and SerialPort is set to the
