@@ -285,7 +285,7 @@ Partial Public Class Form1
                                 splitstartstring += ", NTRIP"
                             Case "S"
                                 splitstartstring += ", Scintillation Monitor"
-                            Case 0
+                            Case "0"
 
                         End Select
                     Else
