@@ -208,6 +208,8 @@ Partial Public Class Form1
                             ucPortsPortBR.boxBaudRate.SelectedIndex = 8
                         Case "57600"
                             ucPortsPortBR.boxBaudRate.SelectedIndex = 9
+                        Case "115200"
+                            ucPortsPortBR.boxBaudRate.SelectedIndex = 10
                         Case "230400"
                             ucPortsPortBR.boxBaudRate.SelectedIndex = 11
                     End Select
@@ -484,7 +486,7 @@ Partial Public Class Form1
                 If IsNumeric(osvbsWeek) And IsNumeric(osvbsSeconds) Then
                     ' Whole weeks are added as days from the fixed epoch, then the seconds. For
                     ' example, week 2 and 3600 seconds give 14 days and 1 hour after it.
-                    Dim newDate As Date = DateAdd(DateInterval.Day, CInt(osvbsWeek) * 7, CDate("January 6, 1980"))
+                    Dim newDate As Date = DateAdd(DateInterval.Day, CInt(osvbsWeek) * 7, New Date(1980, 1, 6))
                     newDate = DateAdd(DateInterval.Second, CInt(osvbsSeconds), newDate)
                     expDate = newDate.ToString
                 End If
@@ -496,7 +498,7 @@ Partial Public Class Form1
 
                 expDate = "Unknown"
                 If IsNumeric(xpWeek) And IsNumeric(xpSeconds) Then
-                    Dim newDate As Date = DateAdd(DateInterval.Day, CInt(xpWeek) * 7, CDate("January 6, 1980"))
+                    Dim newDate As Date = DateAdd(DateInterval.Day, CInt(xpWeek) * 7, New Date(1980, 1, 6))
                     newDate = DateAdd(DateInterval.Second, CInt(xpSeconds), newDate)
                     expDate = newDate.ToString
                 End If
@@ -602,7 +604,7 @@ Partial Public Class Form1
 
             Dim words() As String = line.Split(",")
 
-            If UBound(words) >= 4 Then
+            If UBound(words) >= 9 Then
 
                 Dim tsPAC As String = words(0).Replace(ControlChars.Quote, "")
                 Dim tsSubs As String = words(1)
