@@ -234,6 +234,7 @@ Partial Public Class Form1
             mySocket.Connect(NTRIPCaster, NTRIPPort)
         Catch ex As Exception
             NTRIPUpdateUIThread(100, "Server did not respond.")
+            mySocket.Close()
             ' Aborting the current thread raises ThreadAbortException and ends it here. The code
             ' below is therefore never reached after a failed connect.
             NTRIPThread.Abort()
@@ -248,36 +249,45 @@ Partial Public Class Form1
         ' Commands end with CR LF. The loop sends the whole queued text and then clears it.
         NetworkOutboundQueue = "log versiona once" & vbCrLf
 
-        Do
-            If NetworkOutboundQueue.Length > 0 Then
-                'Send command
-                Dim outBuffer As Byte() = Encoding.ASCII.GetBytes(NetworkOutboundQueue)
-                NetworkOutboundQueue = ""
-                mySocket.Send(outBuffer)
-            End If
+        Try
+            Do
+                If NetworkOutboundQueue.Length > 0 Then
+                    'Send command
+                    Dim outBuffer As Byte() = Encoding.ASCII.GetBytes(NetworkOutboundQueue)
+                    NetworkOutboundQueue = ""
+                    Try
+                        mySocket.Send(outBuffer)
+                    Catch ex As SocketException
+                        NTRIPUpdateUIThread(100, "Connection lost.")
+                        NTRIPThread.Abort()
+                    End Try
+                End If
 
 
-            'Process received data
-            Dim numBytes As Integer = mySocket.Available
-            ' Available lets the loop read only what has already arrived. Receive then does not
-            ' block, and the disconnect flag is still checked on every pass. A chunk can end
-            ' partway through a line.
-            If numBytes > 0 Then
-                Dim buffer(numBytes - 1) As Byte
-                mySocket.Receive(buffer, numBytes, SocketFlags.None)
-                NTRIPUpdateUIThread(5, Encoding.ASCII.GetString(buffer, 0, buffer.Length))
-            End If
+                'Process received data
+                Dim numBytes As Integer = mySocket.Available
+                ' Available lets the loop read only what has already arrived. Receive then does not
+                ' block, and the disconnect flag is still checked on every pass. A chunk can end
+                ' partway through a line.
+                If numBytes > 0 Then
+                    Dim buffer(numBytes - 1) As Byte
+                    mySocket.Receive(buffer, numBytes, SocketFlags.None)
+                    NTRIPUpdateUIThread(5, Encoding.ASCII.GetString(buffer, 0, buffer.Length))
+                End If
 
-            If NTRIPIsConnected = False Then
-                mySocket.Disconnect(False)
-                NTRIPUpdateUIThread(100, "")
-                NTRIPThread.Abort()
-            End If
+                If NTRIPIsConnected = False Then
+                    mySocket.Disconnect(False)
+                    NTRIPUpdateUIThread(100, "")
+                    NTRIPThread.Abort()
+                End If
 
-            ' This gives about ten polls per second. It also sets how long a queued command waits
-            ' to be sent and how soon a disconnect request is noticed.
-            Threading.Thread.Sleep(100) 'avoid this thread to eat all CPU
-        Loop
+                ' This gives about ten polls per second. It also sets how long a queued command waits
+                ' to be sent and how soon a disconnect request is noticed.
+                Threading.Thread.Sleep(100) 'avoid this thread to eat all CPU
+            Loop
+        Finally
+            mySocket.Close()
+        End Try
     End Sub
 
     'this sub can be called from a different thread
@@ -351,6 +361,7 @@ Partial Public Class Form1
                 longestMessage = currentMessage
             End If
         Next
+        g.Dispose()
         ' This widens the whole box, not just the drop-down list, until the list closes.
         boxSerialPort.Width = longestMessage
     End Sub
