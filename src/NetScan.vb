@@ -17,7 +17,7 @@ Public Class NetScan
             props = nics(n).GetIPProperties
             For Each ip As UnicastIPAddressInformation In props.UnicastAddresses
                 Dim ipaddr As String = ip.Address.ToString
-                If ipaddr <> "::1" AndAlso ipaddr <> "127.0.0.1" Then
+                If ipaddr <> "::1" AndAlso ipaddr <> "127.0.0.1" AndAlso ip.Address.AddressFamily = System.Net.Sockets.AddressFamily.InterNetwork Then
                     ScanNetwork(ip.Address, ip.IPv4Mask)
                 End If
             Next
