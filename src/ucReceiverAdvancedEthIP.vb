@@ -27,7 +27,7 @@ Public Class ucReceiverAdvancedEthIP
     ''' </summary>
     Private Sub BackMouseUp(sender As Object, e As MouseEventArgs) Handles MyBase.MouseUp
         If e.Button = Windows.Forms.MouseButtons.XButton1 Then
-            Form1.GoToUC(Form1.ucReceiverAdvanced)
+            Form1.GoToUC(Form1.ucReceiverAdvancedEth)
         End If
     End Sub
 
