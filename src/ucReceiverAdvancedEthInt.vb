@@ -24,7 +24,7 @@ Public Class ucReceiverAdvancedEthInt
         ' XButton1 is the mouse back button. MouseUp on Me fires only for clicks on the control's
         ' own surface, not on its child controls.
         If e.Button = MouseButtons.XButton1 Then
-            Form1.GoToUC(Form1.ucReceiverAdvanced)
+            Form1.GoToUC(Form1.ucReceiverAdvancedEth)
         End If
     End Sub
 
