@@ -20,7 +20,7 @@ Public Class ucReceiverAdvancedEthVCP2
 
     Private Sub BackMouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
         If e.Button = Windows.Forms.MouseButtons.XButton1 Then      ' Go back if mouse button pressed
-            Form1.GoToUC(Form1.ucReceiverAdvanced)
+            Form1.GoToUC(Form1.ucReceiverAdvancedEthVCP)
         End If
     End Sub
 
