@@ -206,14 +206,14 @@ Public Class ucReceiverBase
                         End If
                         ' The first failed check shows its message and leaves the handler, so no
                         ' fix position is sent unless all three values pass.
-                        If (Alt < -1000) Or (Alt > 20000000) Then
+                        If (Alt < -1000) Or (Alt > 10000) Then
                             MsgBox("Altitude needs to be between -1000 and 10000 Meters")
                             Exit Sub
                         End If
                         ' Sends one line, e.g. Lat 12.345678, Lon -87.645321, Alt 250 gives "fix
-                        ' position 12.345678 -87.645321 250". The & operator formats each Decimal
-                        ' with the current culture.
-                        Form1.SendCommandToReceiver("fix position " & Lat & " " & Lon & " " & Alt)
+                        ' position 12.345678 -87.645321 250". Each Decimal is formatted with the
+                        ' invariant culture.
+                        Form1.SendCommandToReceiver("fix position " & Lat.ToString(System.Globalization.CultureInfo.InvariantCulture) & " " & Lon.ToString(System.Globalization.CultureInfo.InvariantCulture) & " " & Alt.ToString(System.Globalization.CultureInfo.InvariantCulture))
                         lblSent.Visible = True
                     Case 1 'Start Self-Survey
                         ' Moving base mode is disabled and any fixed position is cleared before
