@@ -99,7 +99,7 @@ Public Class ucReceiverCorrCellNCaster
             ' IsNumeric also accepts forms like "0080" or "80.6". CInt turns them into 80 and 81,
             ' and that number is what gets sent.
             If IsNumeric(tbC2.Text) Then
-                TempNum = CInt(tbC2.Text)
+                TempNum = CInt(Math.Max(0.0, Math.Min(65536.0, CDbl(tbC2.Text))))
 
                 ' This is the same 1 - 65535 range shown beside the box.
                 If (TempNum < 1 Or TempNum > 65535) Then
