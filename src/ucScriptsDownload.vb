@@ -65,6 +65,7 @@ Public Class ucScriptsDownload
                 BackGroundWorkerDownloadScript.RunWorkerAsync(WorkArguments)
                 btnDownload.Text = "Cancel"
             Catch ex As Exception
+                MsgBox("The previous download is still finishing. Please try again in a moment.")
             End Try
         Else
             ' CancelAsync only sets a flag, which DoWork checks between reads, so a pending
@@ -98,12 +99,20 @@ Public Class ucScriptsDownload
 
         Do
             If BackGroundWorkerDownloadScript.CancellationPending Then
+                ScriptReceiveStream.Close()
                 Me.Invoke(status, "Download aborted by user", 1000)
                 Exit Sub
             End If
             Dim ScriptDownloadBuffer(4095) As Byte 'BufferSize
             ' A count of 0 marks the end of the stream and ends the loop below.
-            Dim count As Integer = ScriptReceiveStream.GetResponseStream.Read(ScriptDownloadBuffer, 0, 4096)
+            Dim count As Integer
+            Try
+                count = ScriptReceiveStream.GetResponseStream.Read(ScriptDownloadBuffer, 0, 4096)
+            Catch ex As Exception
+                ScriptReceiveStream.Close()
+                Me.Invoke(status, "Script file download failed: " & ex.Message, 1000)
+                Exit Sub
+            End Try
             BytesReceived += count
             If ScriptLength > 0 Then
                 ' Worked example: 2048 of 8192 bytes gives 25. ContentLength is -1 when the server
