@@ -41,9 +41,9 @@ Public Class ucWizBMan1
     ''' </summary>
     Private Sub btnSaveCoords_Click(sender As Object, e As EventArgs) Handles btnSaveCoords.Click
 
-        ' Decimal keeps the typed digits exactly, so CStr later gives back 40.123456 rather than a
-        ' binary-rounded double. CDec and CStr both follow the current culture's decimal
-        ' separator.
+        ' Decimal keeps the typed digits exactly, so the command later gives back 40.123456 rather than a
+        ' binary-rounded double. CDec follows the current culture's decimal separator; the
+        ' command text always uses the invariant one.
         Dim dVal1 As Decimal = 0
         Dim dVal2 As Decimal = 0
         Dim dVal3 As Decimal = 0
@@ -90,7 +90,7 @@ Public Class ucWizBMan1
                 Exit Sub
             Else
                 dVal3 = CDec(tbAlt.Text)
-                If dVal3 < -1000 Or dVal3 > 20000000 Then
+                If dVal3 < -1000 Or dVal3 > 10000 Then
                     MsgBox("Altitude needs to be between -1000 and 10000 Meters")
                     Exit Sub
                 End If
@@ -102,7 +102,7 @@ Public Class ucWizBMan1
         Form1.SendCommandToReceiver("movingbasestation disable")
         Form1.SendCommandToReceiver("fix none")
         Form1.SendCommandToReceiver("posave off")
-        Form1.SendCommandToReceiver("fix position " & CStr(dVal1) & " " & CStr(dVal2) & " " & CStr(dVal3))
+        Form1.SendCommandToReceiver("fix position " & dVal1.ToString(System.Globalization.CultureInfo.InvariantCulture) & " " & dVal2.ToString(System.Globalization.CultureInfo.InvariantCulture) & " " & dVal3.ToString(System.Globalization.CultureInfo.InvariantCulture))
         Form1.SendCommandToReceiver("saveconfig")
         ' Moves to port setup only after every command has been sent.
         Form1.GoToUCWizard(Form1.ucWizBPort1)
