@@ -41,6 +41,7 @@ Public Class ucWizBPort1
 
     Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
         ' The chosen port is set on the next page before it is shown.
+        If boxPorts.SelectedItem Is Nothing Then Exit Sub
         Form1.ucWizBPort2.lblPort.Text = boxPorts.SelectedItem
         Form1.GoToUCWizard(Form1.ucWizBPort2)
     End Sub
