@@ -16,9 +16,9 @@ Public Class ucReceiverAdvancedEthDNS
     End Sub
 
     Private Sub BackMouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
-        ' XButton1 is the mouse Back button and leads to the parent Advanced page.
+        ' XButton1 is the mouse Back button and leads to the parent Ethernet page.
         If e.Button = Windows.Forms.MouseButtons.XButton1 Then
-            Form1.GoToUC(Form1.ucReceiverAdvanced)
+            Form1.GoToUC(Form1.ucReceiverAdvancedEth)
         End If
     End Sub
 

@@ -13,7 +13,7 @@ Public Class ucReceiverAdvancedEthVCP
 
     Private Sub BackMouseUp(sender As Object, e As MouseEventArgs) Handles Me.MouseUp
         If e.Button = Windows.Forms.MouseButtons.XButton1 Then 'this is the Back mouse button
-            Form1.GoToUC(Form1.ucReceiverAdvanced)
+            Form1.GoToUC(Form1.ucReceiverAdvancedEth)
         End If
     End Sub
 
