@@ -151,7 +151,7 @@ Partial Public Class Form1
             MsgBox("Error: The port number you specified is not a number.")
             Exit Sub
         Else
-            Num = CInt(Port)
+            Num = CInt(Math.Max(0.0, Math.Min(65536.0, CDbl(Port))))
             ' Accepted ports are 1 to 65535.
             If Num < 1 Or Num > 65535 Then
                 MsgBox("The port number you specified is outside of range 0-65535.")
