@@ -98,7 +98,8 @@ Public Class CorrectionTests
     <Fact>
     Public Sub K4_OmniStarStatusAndSettings()
         OpenCorrectionPage("lblOmni")
-        Dim vbs = New Date(1980, 1, 6).AddDays(1538 * 7).AddSeconds(259199).ToString
+        Dim vbsExpiry = New Date(1980, 1, 6).AddDays(1538 * 7).AddSeconds(259199)
+        Dim vbs = vbsExpiry.ToString
         Assert.Equal({"Current Frequency: 1557.571 MHz", "OmniStar Serial Number: 118345", "OmniStar VBS: FIXEDTIME, Expires " & vbs},
                      Run(Function(f) {f.ucReceiverCorrOmni.lblFreq.Text, f.ucReceiverCorrOmni.lblOSN.Text, f.ucReceiverCorrOmni.lblVBS.Text}))
         Assert.StartsWith("OmniStar HP: FIXEDTIME, Expires ", Run(Function(f) f.ucReceiverCorrOmni.lblXPHP.Text))
@@ -117,6 +118,12 @@ Public Class CorrectionTests
                                                                 Pick(f.ucReceiverCorrOmniSet.boxBaudRate, 4)
                                                                 Click(f.ucReceiverCorrOmniSet.btnSet)
                                                             End Sub))
+
+        Dim arabic = Globalization.CultureInfo.GetCultureInfo("ar-SA")
+        InCulture(arabic.Name, Sub()
+                                   OpenCorrectionPage("lblOmni")
+                                   Assert.Equal("OmniStar VBS: FIXEDTIME, Expires " & vbsExpiry.ToString(arabic), Run(Function(f) f.ucReceiverCorrOmni.lblVBS.Text))
+                               End Sub)
     End Sub
 
     <Fact>
@@ -232,6 +239,10 @@ Public Class CorrectionTests
         Assert.Equal("The port number needs to be between 1 and 65535.", Answer(Sub(f)
                                                                                     f.ucReceiverCorrCellNCaster.tbC1.Text = "127.0.0.1"
                                                                                     f.ucReceiverCorrCellNCaster.tbC2.Text = "70000"
+                                                                                    Click(f.ucReceiverCorrCellNCaster.btnSet)
+                                                                                End Sub, "OK").Single)
+        Assert.Equal("The port number needs to be between 1 and 65535.", Answer(Sub(f)
+                                                                                    f.ucReceiverCorrCellNCaster.tbC2.Text = "99999999999"
                                                                                     Click(f.ucReceiverCorrCellNCaster.btnSet)
                                                                                 End Sub, "OK").Single)
         Run(Sub(f)

@@ -41,6 +41,7 @@ Public Class NetworkTests
         Assert.StartsWith("You need to specify the host address and port separated by a colon", refused("127.0.0.1"))
         Assert.Equal("Error: The port number you specified is not a number.", refused("127.0.0.1:port"))
         Assert.Equal("The port number you specified is outside of range 0-65535.", refused("127.0.0.1:65536"))
+        Assert.Equal("The port number you specified is outside of range 0-65535.", refused("127.0.0.1:99999999999"))
         Assert.Equal("The port number you specified is outside of range 0-65535.", refused("127.0.0.1:0"))
         Assert.Equal("Connect", Run(Function(f) f.btnSerialConnect.Text))
     End Sub
@@ -54,6 +55,20 @@ Public Class NetworkTests
         ConnectNetwork("127.0.0.1:" & port)
         Assert.True(WaitFor(Function(f) f.rtbEvents.Text.Contains("Network client is disconnected. Server did not respond.")))
         Assert.True(WaitFor(Function(f) f.btnSerialConnect.Text = "Connect"))
+    End Sub
+
+    <Fact>
+    Public Sub C3_ALinkTheReceiverClosedIsLoggedAsLostWhenCommandsAreSent()
+        Using receiver As New TestReceiver
+            ConnectNetwork(receiver.Host)
+            receiver.ReadCommand()
+            receiver.Dispose()
+            Run(Sub(f) Click(f.ucHome.btnSaveConfig))
+            Threading.Thread.Sleep(500)
+            Run(Sub(f) Click(f.ucHome.btnSaveConfig))
+            Assert.True(WaitFor(Function(f) f.rtbEvents.Text.EndsWith("Network client is disconnected. Connection lost.")))
+            Assert.Equal("Connect", Run(Function(f) f.btnSerialConnect.Text))
+        End Using
     End Sub
 
     <Fact>

@@ -55,6 +55,11 @@ Public Class ReceiverTests
             End Sub)
         Assert.Equal({"fix position 51.5 -114.25 1048"}, setAs(3, 0, -1))
         Assert.True(Run(Function(f) f.ucReceiverBase.lblSent.Visible))
+        Run(Sub(f)
+                f.ucReceiverBase.tbLat.Text = "51,5"
+                f.ucReceiverBase.tbLon.Text = "-114,25"
+            End Sub)
+        InCulture("de-DE", Sub() Assert.Equal({"fix position 51.5 -114.25 1048"}, setAs(3, 0, -1)))
     End Sub
 
     <Fact>

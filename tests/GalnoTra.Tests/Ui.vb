@@ -117,6 +117,20 @@ Public Module Ui
         Return CStr(field.GetValue(dialog))
     End Function
 
+    ''' <summary>
+    ''' Runs the action in the culture named, as a user's regional settings set it. The culture is
+    ''' set on the test's thread, and each Run carries it to the UI thread.
+    ''' </summary>
+    Public Sub InCulture(name As String, a As Action)
+        Dim before = Thread.CurrentThread.CurrentCulture
+        Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.GetCultureInfo(name)
+        Try
+            a()
+        Finally
+            Thread.CurrentThread.CurrentCulture = before
+        End Try
+    End Sub
+
     ''' <summary>Presses Disconnect if the form is connected.</summary>
     Public Sub Disconnect(f As Form1)
         If f.btnSerialConnect.Text <> "Connect" Then Click(f.btnSerialConnect)

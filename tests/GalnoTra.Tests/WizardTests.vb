@@ -116,6 +116,15 @@ Public Class WizardTests
                               Click(f.ucWizBMan1.btnSaveCoords)
                           End Sub))
         Assert.True(Run(Function(f) f.Panel2.Controls.Contains(f.ucWizBPort1)))
+
+        ' Typed with the decimal comma of the user's culture, sent with points.
+        InCulture("de-DE", Sub() Assert.Contains("fix position 51.5 -114.25 1048", Sent(Sub(f)
+                                                                                            f.GoToUCWizard(f.ucWizBMan1)
+                                                                                            f.ucWizBMan1.tbLat.Text = "51,5"
+                                                                                            f.ucWizBMan1.tbLon.Text = "-114,25"
+                                                                                            f.ucWizBMan1.tbAlt.Text = "1048"
+                                                                                            Click(f.ucWizBMan1.btnSaveCoords)
+                                                                                        End Sub)))
     End Sub
 
     <Fact>
@@ -133,6 +142,7 @@ Public Class WizardTests
         Assert.Equal("Latitude needs to be between -90 and 90", refused("-90.5", "0", "0"))
         Assert.Equal("Longitude needs to be between -180 and 180", refused("0", "180.5", "0"))
         Assert.Equal("Altitude needs to be between -1000 and 10000 Meters", refused("0", "0", "-1001"))
+        Assert.Equal("Altitude needs to be between -1000 and 10000 Meters", refused("0", "0", "10001"))
         Assert.Equal("The Latitude you entered isn't numeric.", refused("north", "0", "0"))
         Assert.Empty(Stream())
     End Sub
