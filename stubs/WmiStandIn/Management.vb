@@ -1,5 +1,5 @@
 ' Stand-in for Windows' WMI (System.Management), which these machines do not have: Mono's
-' ManagementObjectSearcher throws in its constructor. Only the members that Form1.2.vb calls are
+' ManagementObjectSearcher throws in its constructor. Only the members that Form1.Connection.vb calls are
 ' here. A query is answered with no WMI entries, so the serial ports show without descriptions.
 Namespace System.Management
 
