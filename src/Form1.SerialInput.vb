@@ -486,7 +486,7 @@ Partial Public Class Form1
             ' RMC gives the speed in knots; one knot is 1.852 km/h.
             SpeedString = Format(cursogr * 1.852D, "0.0") & " Km/Hr"
             ' Chr(176) is the degree sign. A course of 123.456 is shown as "123.5° (SE)".
-            HeadingString = Format(courtr, "0.0").ToString & Chr(176) & " (" & __direction & ")"
+            HeadingString = Format(courtr, "0.0") & Chr(176) & " (" & __direction & ")"
 
         End If
 
