@@ -213,7 +213,7 @@ Public Class ucReceiverBase
                         ' Sends one line, e.g. Lat 12.345678, Lon -87.645321, Alt 250 gives "fix
                         ' position 12.345678 -87.645321 250". Each Decimal is formatted with the
                         ' invariant culture.
-                        Form1.SendCommandToReceiver("fix position " & Lat.ToString(System.Globalization.CultureInfo.InvariantCulture) & " " & Lon.ToString(System.Globalization.CultureInfo.InvariantCulture) & " " & Alt.ToString(System.Globalization.CultureInfo.InvariantCulture))
+                        Form1.SendCommandToReceiver(String.Format(System.Globalization.CultureInfo.InvariantCulture, "fix position {0} {1} {2}", Lat, Lon, Alt))
                         lblSent.Visible = True
                     Case 1 'Start Self-Survey
                         ' Moving base mode is disabled and any fixed position is cleared before

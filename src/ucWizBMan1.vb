@@ -41,8 +41,8 @@ Public Class ucWizBMan1
     ''' </summary>
     Private Sub btnSaveCoords_Click(sender As Object, e As EventArgs) Handles btnSaveCoords.Click
 
-        ' Decimal keeps the typed digits exactly, so the command later gives back 40.123456 rather than a
-        ' binary-rounded double. CDec follows the current culture's decimal separator; the
+        ' Decimal keeps the typed digits exactly, so the command later gives back 40.123456 rather
+        ' than a binary-rounded double. CDec follows the current culture's decimal separator; the
         ' command text always uses the invariant one.
         Dim dVal1 As Decimal = 0
         Dim dVal2 As Decimal = 0
@@ -102,7 +102,7 @@ Public Class ucWizBMan1
         Form1.SendCommandToReceiver("movingbasestation disable")
         Form1.SendCommandToReceiver("fix none")
         Form1.SendCommandToReceiver("posave off")
-        Form1.SendCommandToReceiver("fix position " & dVal1.ToString(System.Globalization.CultureInfo.InvariantCulture) & " " & dVal2.ToString(System.Globalization.CultureInfo.InvariantCulture) & " " & dVal3.ToString(System.Globalization.CultureInfo.InvariantCulture))
+        Form1.SendCommandToReceiver(String.Format(System.Globalization.CultureInfo.InvariantCulture, "fix position {0} {1} {2}", dVal1, dVal2, dVal3))
         Form1.SendCommandToReceiver("saveconfig")
         ' Moves to port setup only after every command has been sent.
         Form1.GoToUCWizard(Form1.ucWizBPort1)
